@@ -42,7 +42,7 @@ namespace SmartDeviceProject3
             this.Normal.Size = new System.Drawing.Size(223, 45);
             this.Normal.TabIndex = 0;
             this.Normal.Text = "Normal";
-            this.Normal.Click += new System.EventHandler(this.button1_Click);
+            this.Normal.Click += new System.EventHandler(this.Normal_Click);
             // 
             // BtnHighPitch
             // 

@@ -10,7 +10,7 @@ namespace SmartDeviceProject3
             InitializeComponent();
         }
 
-        private void button1_Click(object sender, EventArgs e)
+        private void Normal_Click(object sender, EventArgs e)
         {
             // Flags of 0 play synchronously, so the UI thread blocks until the sound finishes. The
             // name is looked up as a registered sound or a wave file.
